@@ -1,5 +1,3 @@
-Imports Sample0
-
 ' Works Sample0Form through its controls, with the ACCES32 stand-in beneath as the port space.
 Public Class Sample0FormTests
 

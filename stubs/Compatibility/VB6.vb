@@ -66,7 +66,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
   End Class
 
   Public Module Support
-    Public Function Format(ByVal Expression As Object, Optional ByVal Style As String = "") As String
+    Public Function Format(ByVal Expression As Object, ByVal Style As String) As String
       Return Strings.Format(Expression, Style)
     End Function
   End Module
