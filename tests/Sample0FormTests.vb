@@ -8,11 +8,11 @@ Public Class Sample0FormTests
   Private Const AIM32 As Integer = &H320
 
   ' Shows a new form, so Load runs, with the A/D card's end of conversion and count set.
-  Private Function Shown(ByVal EOC As Boolean, ByVal Count As Integer) As Sample0Form
+  Private Function Shown(ByVal Count As Integer) As Sample0Form
     For Port As Integer = 0 To 3
       OutPortB(AIM32 + Port, 0)
     Next
-    OutPortB(Base, If(EOC, &H80, 0))
+    OutPortB(Base, &H80)
     OutPortB(Base + 2, Count And &HFF)
     OutPortB(Base + 3, Count >> 8)
     Dim Form As New Sample0Form
@@ -63,7 +63,7 @@ Public Class Sample0FormTests
   Public Sub GainSetsRangeAndScale()
     Dim Gains() As String = {"0.5", "1", "2", "50", "100", "200"}
     Dim Volts() As String = {"5", "2.5", "1.25", ".05", ".025", ".0125"}
-    Using Form As Sample0Form = Shown(True, 2048)
+    Using Form As Sample0Form = Shown(2048)
       Form.StartButton.PerformClick()
       For i As Integer = 0 To 5
         Form.GainComboBox.SelectedIndex = i
@@ -77,7 +77,7 @@ Public Class Sample0FormTests
 
   <Fact>
   Public Sub EndedOptionsShowRowsAndWriteControlByte()
-    Using Form As Sample0Form = Shown(True, 2048)
+    Using Form As Sample0Form = Shown(2048)
       Form.StartButton.PerformClick()
       Form._EndOption_1.Checked = True
       Assert.Equal(0, Form.Ended)
@@ -101,7 +101,7 @@ Public Class Sample0FormTests
 
   <Fact>
   Public Sub StartThenAbort()
-    Using Form As Sample0Form = Shown(True, 2048)
+    Using Form As Sample0Form = Shown(2048)
       Form.BaseEdit.Text = "2A0"
       Form.AIM32Edit.Text = "34f"
       OutPortB(&H350, 0)
@@ -123,7 +123,7 @@ Public Class Sample0FormTests
 
   <Fact>
   Public Sub ScanShowsVoltsTimeoutsAndOnlyDifferentialRows()
-    Using Form As Sample0Form = Shown(True, 2048)
+    Using Form As Sample0Form = Shown(2048)
       Form.GainComboBox.SelectedIndex = 1
       Form.StartButton.PerformClick()
       Tick(Form)
@@ -144,7 +144,7 @@ Public Class Sample0FormTests
 
   <Fact>
   Public Sub GainOutsideTheListKeepsRange()
-    Using Form As Sample0Form = Shown(True, 2048)
+    Using Form As Sample0Form = Shown(2048)
       Form.GainComboBox.SelectedIndex = 2
       Form.GainComboBox.Text = "10"
       Raise(Form.GainComboBox, "OnSelectedIndexChanged")
@@ -155,7 +155,7 @@ Public Class Sample0FormTests
 
   <Fact>
   Public Sub CountKeepsTwelveBits()
-    Using Form As Sample0Form = Shown(True, &HF800)
+    Using Form As Sample0Form = Shown(&HF800)
       Form.GainComboBox.SelectedIndex = 1
       Form.StartButton.PerformClick()
       Tick(Form)

@@ -58,10 +58,6 @@ short VBOutPortB(int port, unsigned char value)
 /* The form declares the value as a Byte, so the high byte written at port + 1 is always zero. */
 short VBOutPort(int port, unsigned char value)
 {
-    unsigned char *p = space();
-    if (p) {
-        p[port & 0xFFFF] = value;
-        p[(port + 1) & 0xFFFF] = 0;
-    }
-    return 0;
+    VBOutPortB(port, value);
+    return VBOutPortB(port + 1, 0);
 }
