@@ -116,7 +116,7 @@ Friend Class Sample0Form
           ' This parses the box text as hex; text that isn't valid hex throws.
           BaseAddress = CInt("&H" & BaseEdit.Text)
           AIM32Addr = CInt("&H" & AIM32Edit.Text)
-          OutPort(AIM32Addr + 1, 16 + Ended + CalSpace)
+          OutPortB(AIM32Addr + 1, 16 + Ended + CalSpace)
           TestTimer.Enabled = True
 
         End If

@@ -105,10 +105,12 @@ Public Class Sample0FormTests
       Form.BaseEdit.Text = "2A0"
       Form.AIM32Edit.Text = "34f"
       OutPortB(&H350, 0)
+      OutPortB(&H351, &H5A)
       Form.StartButton.PerformClick()
       Assert.Equal(&H2A0, Form.BaseAddress)
       Assert.Equal(&H34F, Form.AIM32Addr)
       Assert.Equal(17, CInt(InPortB(&H350)))
+      Assert.Equal(&H5A, CInt(InPortB(&H351)))
       Assert.False(Form.BaseEdit.Enabled)
       Assert.False(Form.AIM32Edit.Enabled)
       Assert.True(Form.TestTimer.Enabled)
