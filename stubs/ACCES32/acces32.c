@@ -54,10 +54,3 @@ short VBOutPortB(int port, unsigned char value)
         p[port & 0xFFFF] = value;
     return 0;
 }
-
-/* The form declares the value as a Byte, so the high byte written at port + 1 is always zero. */
-short VBOutPort(int port, unsigned char value)
-{
-    VBOutPortB(port, value);
-    return VBOutPortB(port + 1, 0);
-}
